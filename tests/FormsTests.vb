@@ -36,4 +36,18 @@ Public Class FormsTests
             Xunit.Assert.Equal("HTML - Common Page", restarted.ToolStripComboBox1.Text)
         End Using
     End Sub
+
+    <Xunit.Fact>
+    Public Sub AboutShowsWhatTheProgramIs()
+        Dim forms = Global.AldeLio.My.MyProject.Forms
+        Dim about = forms.About
+        Dim shown As String = Nothing
+        forms.Form1.Show()
+        forms.Form1.BeginInvoke(New Action(Sub()
+                                               shown = If(about.Visible, about.Label1.Text, "")
+                                               about.Close()
+                                           End Sub))
+        forms.Form1.AboutToolStripMenuItem.PerformClick()
+        Xunit.Assert.Equal("Melvira HTML-Ide" & vbLf & vbLf & "An editor for HTML and PHP pages.", shown.Replace(vbCr, ""))
+    End Sub
 End Class
