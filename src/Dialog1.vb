@@ -24,7 +24,7 @@ Public Class Dialog1
             "</html>"
         End If
         Me.Close()
-        Form1.Opacity = "100"
+        Form1.Opacity = 1
     End Sub
 
     ''' <summary>
